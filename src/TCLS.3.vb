@@ -542,7 +542,7 @@ Partial Public Class TCLS
         Dim Str As String
         Dim StrAry() As String
 
-        If SelectClass <> "blank" Then
+        If SelectClass <> "brank" Then
             While dbWeapon.Peek() <> -1                             'call database weapon.csv
                 Str = dbWeapon.ReadLine()                           'read first line
                 StrAry = Str.Split(","c)                            'and split variable by "," as string
@@ -652,7 +652,7 @@ Partial Public Class TCLS
         Dim Str As String
         Dim StrAry() As String
 
-        If SelectClass <> "blank" Then
+        If SelectClass <> "brank" Then
             While dbMisc1.Peek() <> -1                              'call database misc1.csv
                 Str = dbMisc1.ReadLine()                            'read first line
                 StrAry = Str.Split(","c)                            'and split variable by "," as string
@@ -690,7 +690,7 @@ Partial Public Class TCLS
         Dim Str As String
         Dim StrAry() As String
 
-        If SelectClass <> "blank" Then
+        If SelectClass <> "brank" Then
             While dbMisc2.Peek() <> -1                              'call database misc2.csv
                 Str = dbMisc2.ReadLine()                            'read first line
                 StrAry = Str.Split(","c)                            'and split variable by "," as string

@@ -217,7 +217,7 @@ Partial Public Class TCLS
 		
 	End Function
 	
-	Private Sub DataGridEngine_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridEngine_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridEngine.DoubleClick
 		'エンジン
 		LabelEngineName.Text = DataGridEngine.Item(DataGridEngine.CurrentCell.RowNumber, 0)
 		' The tech field must be set before CheckTech, because CheckTech reads the stored fields,
@@ -244,7 +244,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridPower_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridPower_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridPower.DoubleClick
 		'パワー
 		LabelPowerName.Text = DataGridPower.Item(DataGridPower.CurrentCell.RowNumber, 0)
 		PublicPowerTech = DataGridPower.Item(DataGridPower.CurrentCell.RowNumber, 1)
@@ -261,7 +261,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridComp_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridComp_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridComp.DoubleClick
 		'コンパニオン
 		LabelCompName.Text = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 0)
 		PublicCompTech = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 1)
@@ -280,7 +280,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridWeapon_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridWeapon_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridWeapon.DoubleClick
 		'武装
 		LabelWeaponName.Text = DataGridWeapon.Item(DataGridWeapon.CurrentCell.RowNumber, 0)
 		PublicWeaponTech = DataGridWeapon.Item(DataGridWeapon.CurrentCell.RowNumber, 1)
@@ -302,7 +302,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridArmor_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridArmor_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridArmor.DoubleClick
 		'装甲
 		LabelArmorName.Text = DataGridArmor.Item(DataGridArmor.CurrentCell.RowNumber, 0)
 		PublicArmorTech = DataGridArmor.Item(DataGridArmor.CurrentCell.RowNumber, 1)
@@ -329,7 +329,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridSensor_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridSensor_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridSensor.DoubleClick
 		'センサー
 		LabelSensorName.Text = DataGridSensor.Item(DataGridSensor.CurrentCell.RowNumber, 0)
 		PublicSensorTech = DataGridSensor.Item(DataGridSensor.CurrentCell.RowNumber, 1)
@@ -347,7 +347,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridMisc1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridMisc1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridMisc1.DoubleClick
 		'その他1
 		LabelMisc1Name.Text = DataGridMisc1.Item(DataGridMisc1.CurrentCell.RowNumber, 0)
 		PublicMisc1Tech = DataGridMisc1.Item(DataGridMisc1.CurrentCell.RowNumber, 1)
@@ -361,7 +361,7 @@ Partial Public Class TCLS
 		EquipBasicDataUpdate()
 	End Sub
 	
-	Private Sub DataGridMisc2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DataGridMisc2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridMisc2.DoubleClick
 		'その他2
 		LabelMisc2Name.Text = DataGridMisc2.Item(DataGridMisc2.CurrentCell.RowNumber, 0)
 		PublicMisc2Tech = DataGridMisc2.Item(DataGridMisc2.CurrentCell.RowNumber, 1)

@@ -13,6 +13,7 @@ Partial Public Class TCLS
 #Region "基礎データ"
     Private PublicBaseArmor As Integer
     Private PublicBaseView As Integer
+    Private PublicBaseSpeed As Integer
 #End Region
 
     '装備部品データ

@@ -43,6 +43,7 @@ Partial Public Class TCLS : Inherits System.Windows.Forms.Form
     ''' WithEvents lets Handles clauses bind to these fields. Assigning a new instance to one of
     ''' them unhooks the handlers from the old object and hooks them to the new one.
     ''' </summary>
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
@@ -50,6 +51,9 @@ Partial Public Class TCLS : Inherits System.Windows.Forms.Form
     Friend WithEvents MainMenu As System.Windows.Forms.MainMenu
     Friend WithEvents Tab As System.Windows.Forms.TabControl
     Friend WithEvents TabEngine As System.Windows.Forms.TabPage
+    Friend WithEvents TabPower As System.Windows.Forms.TabPage
+    Friend WithEvents TabComp As System.Windows.Forms.TabPage
+    Friend WithEvents TabWeapon As System.Windows.Forms.TabPage
     Friend WithEvents TabArmor As System.Windows.Forms.TabPage
     Friend WithEvents TabSensor As System.Windows.Forms.TabPage
     Friend WithEvents TabMisc1 As System.Windows.Forms.TabPage
@@ -62,6 +66,9 @@ Partial Public Class TCLS : Inherits System.Windows.Forms.Form
     Friend WithEvents Version As System.Windows.Forms.MenuItem
     Friend WithEvents Panel As System.Windows.Forms.Panel
     Friend WithEvents BoxStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
