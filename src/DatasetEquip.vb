@@ -17,7 +17,7 @@ Public Class DatasetEquip
     Public ReadOnly Misc2 As DataTable = AddTable("Misc2", "Name", "TechLv", "Type", "Effect", "ENuse", "Weight", "Space", "Comp", "Note")
 
     ''' <summary>
-    ''' Every column holds the CSV text as it is; the handlers convert what they read.
+    ''' Every column holds text; the handlers convert what they read.
     ''' </summary>
     Private Function AddTable(ByVal TableName As String, ByVal ParamArray ColumnNames() As String) As DataTable
         Dim Table As DataTable = Tables.Add(TableName)
