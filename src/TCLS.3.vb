@@ -446,6 +446,7 @@ Partial Public Class TCLS
         dbEngine = New StreamReader("rsc\engine.csv", Encoding.GetEncoding(932))
 
         ' Clearing first means a new class replaces the list instead of adding to it.
+        DataGridEngine.DataSource = Nothing
         Me.DatasetEquip.Engine.Rows.Clear()                         'clear equal rows 
 
         Dim EngineRow As Data.DataRow
@@ -477,6 +478,7 @@ Partial Public Class TCLS
     Public Function dbPowerLoad(ByVal SelectClass As String)
         dbPower = New StreamReader("rsc\power.csv", Encoding.GetEncoding(932))
 
+        DataGridPower.DataSource = Nothing
         Me.DatasetEquip.Power.Rows.Clear()                          'clear equal rows 
 
         Dim PowerRow As Data.DataRow
@@ -507,6 +509,7 @@ Partial Public Class TCLS
     Public Function dbCompLoad(ByVal SelectClass As String)
         dbComp = New StreamReader("rsc\computer.csv", Encoding.GetEncoding(932))
 
+        DataGridComp.DataSource = Nothing
         Me.DatasetEquip.Comp.Rows.Clear()                           'clear equal rows 
 
         Dim CompRow As Data.DataRow
@@ -536,6 +539,7 @@ Partial Public Class TCLS
     Public Function dbWeaponLoad(ByVal SelectClass As String)
         dbWeapon = New StreamReader("rsc\weapon.csv", Encoding.GetEncoding(932))
 
+        DataGridWeapon.DataSource = Nothing
         Me.DatasetEquip.Weapon.Rows.Clear()                         'clear equal rows 
 
         Dim WeaponRow As Data.DataRow
@@ -583,6 +587,7 @@ Partial Public Class TCLS
     Public Function dbArmorLoad(ByVal SelectClass As String)
         dbArmor = New StreamReader("rsc\armor.csv", Encoding.GetEncoding(932))
 
+        DataGridArmor.DataSource = Nothing
         Me.DatasetEquip.Armor.Rows.Clear()                          'clear equal rows 
 
         Dim ArmorRow As Data.DataRow
@@ -615,6 +620,7 @@ Partial Public Class TCLS
     Public Function dbSensorLoad(ByVal SelectClass As String)
         dbSensor = New StreamReader("rsc\sensor.csv", Encoding.GetEncoding(932))
 
+        DataGridSensor.DataSource = Nothing
         Me.DatasetEquip.Sensor.Rows.Clear()                         'clear equal rows 
 
         Dim SensorRow As Data.DataRow
@@ -646,6 +652,7 @@ Partial Public Class TCLS
     Public Function dbMisc1Load(ByVal SelectClass As String)
         dbMisc1 = New StreamReader("rsc\misc1.csv", Encoding.GetEncoding(932))
 
+        DataGridMisc1.DataSource = Nothing
         Me.DatasetEquip.Misc1.Rows.Clear()                          'clear equal rows 
 
         Dim Misc1Row As Data.DataRow
@@ -684,6 +691,7 @@ Partial Public Class TCLS
     Public Function dbMisc2Load(ByVal SelectClass As String)
         dbMisc2 = New StreamReader("rsc\misc2.csv", Encoding.GetEncoding(932))
 
+        DataGridMisc2.DataSource = Nothing
         Me.DatasetEquip.Misc2.Rows.Clear()                          'clear equal rows 
 
         Dim Misc2Row As Data.DataRow

@@ -77,6 +77,14 @@ Public Class EquipTests
         Assert.Equal(SystemColors.ControlText, Form.LabelSensorName.ForeColor)
     End Sub
 
+    <Fact> Public Sub AfterAUnitChangeTheSecondRowIsStillEquipped()
+        ' The unit change refills the Misc1 table while its grid has been shown.
+        DoubleClickRow(Form.DataGridMisc1, 1)
+        Form.DataUnit.SelectedIndex = 1
+        DoubleClickRow(Form.DataGridMisc1, 1)
+        Assert.Equal("Misc1 INF 2", Form.LabelMisc1Name.Text)
+    End Sub
+
     <Fact> Public Sub AUnitWithoutSuchAPartShowsNoList()
         ' The seventh INF unit has no misc1, and SPE units have no weapon.
         Form.DataUnit.SelectedIndex = 6
