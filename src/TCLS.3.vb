@@ -472,6 +472,7 @@ Partial Public Class TCLS
                 Me.DatasetEquip.Engine.Rows.Add(EngineRow)          'add database to Engine lists.
             End If
         End While
+        dbEngine.Close()
         DataGridEngine.DataSource = Me.DatasetEquip.Engine          'and reflection to Datagrid
     End Function
 
@@ -503,6 +504,7 @@ Partial Public Class TCLS
                 Me.DatasetEquip.Power.Rows.Add(PowerRow)            'add database to Power lists.
             End If
         End While
+        dbPower.Close()
         DataGridPower.DataSource = Me.DatasetEquip.Power            'and reflection to Datagrid
     End Function
 
@@ -533,6 +535,7 @@ Partial Public Class TCLS
                 Me.DatasetEquip.Comp.Rows.Add(CompRow)              'add database to Comp lists.
             End If
         End While
+        dbComp.Close()
         DataGridComp.DataSource = Me.DatasetEquip.Comp              'and reflection to Datagrid
     End Function
 
@@ -582,6 +585,7 @@ Partial Public Class TCLS
             DataGridWeapon.DataSource = Nothing
 
         End If
+        dbWeapon.Close()
     End Function
 
     Public Function dbArmorLoad(ByVal SelectClass As String)
@@ -613,6 +617,7 @@ Partial Public Class TCLS
                 Me.DatasetEquip.Armor.Rows.Add(ArmorRow)            'add database to Armor lists.
             End If
         End While
+        dbArmor.Close()
         DataGridArmor.DataSource = Me.DatasetEquip.Armor            'and reflection to Datagrid
 
     End Function
@@ -646,6 +651,7 @@ Partial Public Class TCLS
                 Me.DatasetEquip.Sensor.Rows.Add(SensorRow)          'add database to Sensor lists.
             End If
         End While
+        dbSensor.Close()
         DataGridSensor.DataSource = Me.DatasetEquip.Sensor          'and reflection to Datagrid
     End Function
 
@@ -686,6 +692,7 @@ Partial Public Class TCLS
             DataGridMisc1.DataSource = Nothing
 
         End If
+        dbMisc1.Close()
     End Function
 
     Public Function dbMisc2Load(ByVal SelectClass As String)
@@ -722,5 +729,6 @@ Partial Public Class TCLS
         Else
             DataGridMisc2.DataSource = Nothing
         End If
+        dbMisc2.Close()
     End Function
 End Class

@@ -121,6 +121,7 @@ Partial Public Class TCLS
 
     Public Function UnEquipMisc1()
         LabelMisc1Name.Text = “Empty”
+        PublicMisc1ENuse = 0
         PublicMisc1Weight = 0
         PublicMisc1Space = 0
         PublicMisc1Comp = 0
@@ -135,6 +136,7 @@ Partial Public Class TCLS
 
     Public Function UnEquipMisc2()
         LabelMisc2Name.Text = “Empty”
+        PublicMisc2ENuse = 0
         PublicMisc2Weight = 0
         PublicMisc2Space = 0
         PublicMisc2Comp = 0
@@ -176,35 +178,37 @@ Partial Public Class TCLS
             ' An empty file returns Nothing here, and the Split below then throws.
             ProfileData = sr.ReadLine()
             Dim PDarray() As String
-            ' The profile is a single line of 16 comma-separated fields, in the order written by
-            ' the save handler. A part name containing a comma would shift every later field. A
-            ' line with fewer fields throws.
-            PDarray = ProfileData.Split(",")
-            ' NumericUpDown throws ArgumentOutOfRangeException if the value is outside its Minimum
-            ' and Maximum. SelectedIndex throws for anything below -1 or past the item count.
-            DataTac.Value = PDarray(0)
-            DataEdu.Value = PDarray(1)
-            DataMech.Value = PDarray(2)
-            DataHonor.Value = PDarray(3)
-            DataLevel.Value = PDarray(4)
-            ' Class, unit and rank are stored as list positions, not text. Reordering the combo
-            ' box items changes what old profiles load.
-            DataClass.SelectedIndex = PDarray(5)
-            DataUnit.SelectedIndex = PDarray(6)
-            DataRank.SelectedIndex = PDarray(7)
-            LabelEngineName.Text = PDarray(8)
-            LabelPowerName.Text = PDarray(9)
-            LabelCompName.Text = PDarray(10)
-            LabelWeaponName.Text = PDarray(11)
-            LabelArmorName.Text = PDarray(12)
-            LabelSensorName.Text = PDarray(13)
-            LabelMisc1Name.Text = PDarray(14)
-            LabelMisc2Name.Text = PDarray(15)
-
-            ' Every field is already in PDarray, so the profile file can be closed before the part
-            ' lookups.
-            sr.Close()
-            StreamR.Close()
+            Try
+                ' The profile is a single line of 16 comma-separated fields, in the order written by
+                ' the save handler. A part name containing a comma would shift every later field. A
+                ' line with fewer fields throws.
+                PDarray = ProfileData.Split(",")
+                ' NumericUpDown throws ArgumentOutOfRangeException if the value is outside its Minimum
+                ' and Maximum. SelectedIndex throws for anything below -1 or past the item count.
+                DataTac.Value = PDarray(0)
+                DataEdu.Value = PDarray(1)
+                DataMech.Value = PDarray(2)
+                DataHonor.Value = PDarray(3)
+                DataLevel.Value = PDarray(4)
+                ' Class, unit and rank are stored as list positions, not text. Reordering the combo
+                ' box items changes what old profiles load.
+                DataClass.SelectedIndex = PDarray(5)
+                DataUnit.SelectedIndex = PDarray(6)
+                DataRank.SelectedIndex = PDarray(7)
+                LabelEngineName.Text = PDarray(8)
+                LabelPowerName.Text = PDarray(9)
+                LabelCompName.Text = PDarray(10)
+                LabelWeaponName.Text = PDarray(11)
+                LabelArmorName.Text = PDarray(12)
+                LabelSensorName.Text = PDarray(13)
+                LabelMisc1Name.Text = PDarray(14)
+                LabelMisc2Name.Text = PDarray(15)
+            Finally
+                ' Every field is already in PDarray, so the profile file can be closed before the
+                ' part lookups. Closing it here also releases it when a field above throws.
+                sr.Close()
+                StreamR.Close()
+            End Try
 
             ' "Empty" is the same text the UnEquip methods write and the save handler stores. This
             ' comparison relies on that round trip.
@@ -247,6 +251,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbEngine.Close()
             End If
 
             If PDarray(9) = “Empty” Then
@@ -272,6 +277,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbPower.Close()
             End If
 
             If PDarray(10) = “Empty” Then
@@ -297,6 +303,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbComp.Close()
             End If
 
             If PDarray(11) = “Empty” Then
@@ -331,6 +338,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbWeapon.Close()
             End If
 
             If PDarray(12) = “Empty” Then
@@ -367,6 +375,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbArmor.Close()
             End If
 
             If PDarray(13) = “Empty” Then
@@ -393,6 +402,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbSensor.Close()
             End If
 
             If PDarray(14) = “Empty” Then
@@ -415,6 +425,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbMisc1.Close()
             End If
 
             If PDarray(15) = “Empty” Then
@@ -437,6 +448,7 @@ Partial Public Class TCLS
                         EquipBasicDataUpdate()
                     End If
                 End While
+                dbMisc2.Close()
             End If
 
         End If
