@@ -222,19 +222,19 @@ Partial Public Class TCLS
                 While (dbEngine.Peek() <> -1)
                     Dim strBufferEngine As String = _
                         dbEngine.ReadLine()
-                    Dim Book1() As String
-                    Book1 = strBufferEngine.Split(",")
+                    Dim StrAry() As String
+                    StrAry = strBufferEngine.Split(",")
                     ' Column 1 holds the part name and must match the profile text exactly. The
                     ' loop does not stop at the first match, so the last matching row wins. A row
                     ' with fewer columns than are read throws. If no row matches, the label keeps
                     ' the name but the stats stay as before.
-                    If Book1(1) = PDarray(8) Then
-                        PublicEngineTech = Book1(3)
+                    If StrAry(1) = PDarray(8) Then
+                        PublicEngineTech = StrAry(3)
                         ' CheckTech runs after each tech value is assigned, so it sees the new
                         ' requirement.
                         CheckTech()
                         Dim EngineHonor As Integer
-                        PublicEngineHealth = Book1(4)
+                        PublicEngineHealth = StrAry(4)
                         ' Honor counts in whole steps of 10000, each adding 1% to health. For
                         ' example, with honor 25000 the step is 2 and the multiplier is 1.02. With
                         ' level 10, tac 5, engine 100, armor 50 and base 1000, health is Int(1000
@@ -244,10 +244,10 @@ Partial Public Class TCLS
                             (DataLevel.Value * 3 + DataTac.Value * 3 + _
                              PublicEngineHealth + PublicArmorHealth) * _
                             (1 + EngineHonor / 100))
-                        PublicEngineENuse = Book1(6)
-                        PublicEngineWeight = Book1(7)
-                        PublicEngineSpace = Book1(8)
-                        PublicEngineComp = Book1(9)
+                        PublicEngineENuse = StrAry(6)
+                        PublicEngineWeight = StrAry(7)
+                        PublicEngineSpace = StrAry(8)
+                        PublicEngineComp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -262,18 +262,18 @@ Partial Public Class TCLS
                 While (dbPower.Peek() <> -1)
                     Dim strBufferPower As String = _
                         dbPower.ReadLine()
-                    Dim Book2() As String
-                    Book2 = strBufferPower.Split(",")
-                    If Book2(1) = PDarray(9) Then
-                        PublicPowerTech = Book2(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferPower.Split(",")
+                    If StrAry(1) = PDarray(9) Then
+                        PublicPowerTech = StrAry(3)
                         CheckTech()
                         ' Max energy and regen go straight to the labels from columns 4 and 5. No
                         ' field keeps them.
-                        LabelMaxEn.Text = Book2(4)
-                        LabelEnRegen.Text = Book2(5)
-                        PublicPowerWeight = Book2(7)
-                        PublicPowerSpace = Book2(8)
-                        PublicPowerComp = Book2(9)
+                        LabelMaxEn.Text = StrAry(4)
+                        LabelEnRegen.Text = StrAry(5)
+                        PublicPowerWeight = StrAry(7)
+                        PublicPowerSpace = StrAry(8)
+                        PublicPowerComp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -288,18 +288,18 @@ Partial Public Class TCLS
                 While (dbComp.Peek() <> -1)
                     Dim strBufferComp As String = _
                         dbComp.ReadLine()
-                    Dim Book3() As String
-                    Book3 = strBufferComp.Split(",")
-                    If Book3(1) = PDarray(10) Then
-                        PublicCompTech = Book3(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferComp.Split(",")
+                    If StrAry(1) = PDarray(10) Then
+                        PublicCompTech = StrAry(3)
                         CheckTech()
-                        LabelMaxComp.Text = Book3(4)
+                        LabelMaxComp.Text = StrAry(4)
                         ' Column 4 is both shown and kept as the computer's capacity.
-                        PublicCompMaxComp = Book3(4)
-                        PublicCompENuse = Book3(6)
-                        PublicCompWeight = Book3(7)
-                        PublicCompSpace = Book3(8)
-                        PublicCompComp = Book3(9)
+                        PublicCompMaxComp = StrAry(4)
+                        PublicCompENuse = StrAry(6)
+                        PublicCompWeight = StrAry(7)
+                        PublicCompSpace = StrAry(8)
+                        PublicCompComp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -314,27 +314,27 @@ Partial Public Class TCLS
                 While (dbWeapon.Peek() <> -1)
                     Dim strBufferWeapon As String = _
                         dbWeapon.ReadLine()
-                    Dim Book4() As String
-                    Book4 = strBufferWeapon.Split(",")
-                    If Book4(1) = PDarray(11) Then
-                        PublicWeaponTech = Book4(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferWeapon.Split(",")
+                    If StrAry(1) = PDarray(11) Then
+                        PublicWeaponTech = StrAry(3)
                         CheckTech()
-                        LabelFp.Text = Book4(4)
+                        LabelFp.Text = StrAry(4)
                         ' The cooldown column is stored in hundredths of a second.
-                        LabelCd.Text = Book4(5) / 100
+                        LabelCd.Text = StrAry(5) / 100
                         ' Firepower per second is truncated to two decimals. For example, fp 50
                         ' and cd 150 give Int(50 / 150 * 10000) / 100 = 33.33, while LabelCd shows
                         ' 1.5.
-                        LabelFps.Text = Int(Book4(4) / Book4(5) * 10000) / 100
+                        LabelFps.Text = Int(StrAry(4) / StrAry(5) * 10000) / 100
                         ' Weapon range uses the same divide-by-20 scale as view range, so the two
                         ' labels can be compared.
-                        LabelRange.Text = Book4(6) / 20
+                        LabelRange.Text = StrAry(6) / 20
                         ' Weapon rows have three extra columns, so energy, weight, space and comp
                         ' sit at 9-12 instead of 6-9.
-                        PublicWeaponENuse = Book4(9)
-                        PublicWeaponWeight = Book4(10)
-                        PublicWeaponSpace = Book4(11)
-                        PublicWeaponComp = Book4(12)
+                        PublicWeaponENuse = StrAry(9)
+                        PublicWeaponWeight = StrAry(10)
+                        PublicWeaponSpace = StrAry(11)
+                        PublicWeaponComp = StrAry(12)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -349,13 +349,13 @@ Partial Public Class TCLS
                 While (dbArmor.Peek() <> -1)
                     Dim strBufferArmor As String = _
                         dbArmor.ReadLine()
-                    Dim Book5() As String
-                    Book5 = strBufferArmor.Split(",")
-                    If Book5(1) = PDarray(12) Then
-                        PublicArmorTech = Book5(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferArmor.Split(",")
+                    If StrAry(1) = PDarray(12) Then
+                        PublicArmorTech = StrAry(3)
                         CheckTech()
-                        PublicArmorHealth = Book5(4)
-                        PublicArmorArmor = Book5(5)
+                        PublicArmorHealth = StrAry(4)
+                        PublicArmorArmor = StrAry(5)
                         LabelArmor.Text = PublicBaseArmor + PublicArmorArmor
                         Dim ArmorHonor As Integer
                         ArmorHonor = Int(DataHonor.Value / 10000)
@@ -368,10 +368,10 @@ Partial Public Class TCLS
                             (1 + ArmorHonor / 100))
                         ' Armor rows shift energy, weight, space and comp to columns 7-10 because
                         ' column 5 holds armor.
-                        PublicArmorENuse = Book5(7)
-                        PublicArmorWeight = Book5(8)
-                        PublicArmorSpace = Book5(9)
-                        PublicArmorComp = Book5(10)
+                        PublicArmorENuse = StrAry(7)
+                        PublicArmorWeight = StrAry(8)
+                        PublicArmorSpace = StrAry(9)
+                        PublicArmorComp = StrAry(10)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -386,19 +386,19 @@ Partial Public Class TCLS
                 While (dbSensor.Peek() <> -1)
                     Dim strBufferSensor As String = _
                         dbSensor.ReadLine()
-                    Dim Book6() As String
-                    Book6 = strBufferSensor.Split(",")
-                    If Book6(1) = PDarray(13) Then
-                        PublicSensorTech = Book6(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferSensor.Split(",")
+                    If StrAry(1) = PDarray(13) Then
+                        PublicSensorTech = StrAry(3)
                         CheckTech()
                         ' The sensor column is divided by 20 to get view units. For example, 400
                         ' becomes 20. That is why the range fields are Double.
-                        PublicSensorRange = Book6(4) / 20
+                        PublicSensorRange = StrAry(4) / 20
                         LabelView.Text = (PublicBaseView + 0) / 20 + PublicSensorRange + PublicMiscRange
-                        PublicSensorENuse = Book6(6)
-                        PublicSensorWeight = Book6(7)
-                        PublicSensorSpace = Book6(8)
-                        PublicSensorComp = Book6(9)
+                        PublicSensorENuse = StrAry(6)
+                        PublicSensorWeight = StrAry(7)
+                        PublicSensorSpace = StrAry(8)
+                        PublicSensorComp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -413,15 +413,15 @@ Partial Public Class TCLS
                 While (dbMisc1.Peek() <> -1)
                     Dim strBufferMisc1 As String = _
                         dbMisc1.ReadLine()
-                    Dim Book7() As String
-                    Book7 = strBufferMisc1.Split(",")
-                    If Book7(1) = PDarray(14) Then
-                        PublicMisc1Tech = Book7(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferMisc1.Split(",")
+                    If StrAry(1) = PDarray(14) Then
+                        PublicMisc1Tech = StrAry(3)
                         CheckTech()
-                        PublicMisc1ENuse = Book7(6)
-                        PublicMisc1Weight = Book7(7)
-                        PublicMisc1Space = Book7(8)
-                        PublicMisc1Comp = Book7(9)
+                        PublicMisc1ENuse = StrAry(6)
+                        PublicMisc1Weight = StrAry(7)
+                        PublicMisc1Space = StrAry(8)
+                        PublicMisc1Comp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While
@@ -436,15 +436,15 @@ Partial Public Class TCLS
                 While (dbMisc2.Peek() <> -1)
                     Dim strBufferMisc2 As String = _
                         dbMisc2.ReadLine()
-                    Dim Book8() As String
-                    Book8 = strBufferMisc2.Split(",")
-                    If Book8(1) = PDarray(15) Then
-                        PublicMisc2Tech = Book8(3)
+                    Dim StrAry() As String
+                    StrAry = strBufferMisc2.Split(",")
+                    If StrAry(1) = PDarray(15) Then
+                        PublicMisc2Tech = StrAry(3)
                         CheckTech()
-                        PublicMisc2ENuse = Book8(6)
-                        PublicMisc2Weight = Book8(7)
-                        PublicMisc2Space = Book8(8)
-                        PublicMisc2Comp = Book8(9)
+                        PublicMisc2ENuse = StrAry(6)
+                        PublicMisc2Weight = StrAry(7)
+                        PublicMisc2Space = StrAry(8)
+                        PublicMisc2Comp = StrAry(9)
                         EquipBasicDataUpdate()
                     End If
                 End While

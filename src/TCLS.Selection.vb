@@ -358,14 +358,14 @@ Partial Public Class TCLS
     End Sub
 
     Private Sub DataTac_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataTac.ValueChanged
-        Dim DataYsFriendship As Integer
+        Dim Cha_HealthPar As Integer
         ' Honour counts in whole steps of 10000, each worth one percent, so 19999 still gives 1.
-        DataYsFriendship = CInt(Int(DataHonor.Value / 10000))
+        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
         ' Only the part after PublicBaseHealth is scaled by the honour bonus. Example: base 100,
         ' level 10, tac 5, engine 20, armour 30 and honour 25000 give 100 + 95 * 1.02 = 196.9,
         ' shown as 196. The same formula is repeated in the Honor and Level handlers and must stay
         ' identical.
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + DataYsFriendship / 100)))
+        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
     End Sub
 
     Private Sub DataEdu_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataEdu.ValueChanged
@@ -377,15 +377,15 @@ Partial Public Class TCLS
     ''' Only health is recalculated, since tech does not depend on honour.
     ''' </summary>
     Private Sub DataHonor_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataHonor.ValueChanged
-        Dim DataYsFriendship As Integer
-        DataYsFriendship = CInt(Int(DataHonor.Value / 10000))
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + DataYsFriendship / 100)))
+        Dim Cha_HealthPar As Integer
+        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
+        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
     End Sub
 
     Private Sub DataLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataLevel.ValueChanged
-        Dim YsFriendship As Integer
-        YsFriendship = CInt(Int(DataHonor.Value / 10000))
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + YsFriendship / 100)))
+        Dim Cha_HealthPar As Integer
+        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
+        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
         LabelTech.Text = CStr(DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10))
         Call CheckTech()
     End Sub
