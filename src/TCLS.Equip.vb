@@ -336,7 +336,7 @@ Partial Public Class TCLS
 		CheckTech()
 		PublicSensorRange = DataGridSensor.Item(DataGridSensor.CurrentCell.RowNumber, 2)
 		' Only the sensor range is replaced; the extra range already stored is kept in the sum.
-		LabelView.Text = (PublicBaseView + 0) / 20 + PublicSensorRange + PublicMiscRange
+		LabelView.Text = PublicBaseView / 20 + PublicSensorRange + PublicMiscRange
 		
 		PublicSensorENuse = DataGridSensor.Item(DataGridSensor.CurrentCell.RowNumber, 4)
 		PublicSensorWeight = DataGridSensor.Item(DataGridSensor.CurrentCell.RowNumber, 5)

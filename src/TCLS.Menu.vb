@@ -102,7 +102,7 @@ Partial Public Class TCLS
         PublicSensorRange = 0
         ' View is base view / 20 plus sensor and misc range. For example, base 200 with no misc
         ' range shows 10 after unequipping.
-        LabelView.Text = (PublicBaseView + 0) / 20 + PublicSensorRange + PublicMiscRange
+        LabelView.Text = PublicBaseView / 20 + PublicSensorRange + PublicMiscRange
         PublicSensorENuse = 0
         PublicSensorWeight = 0
         PublicSensorSpace = 0
@@ -394,7 +394,7 @@ Partial Public Class TCLS
                         ' The sensor column is divided by 20 to get view units. For example, 400
                         ' becomes 20. That is why the range fields are Double.
                         PublicSensorRange = StrAry(4) / 20
-                        LabelView.Text = (PublicBaseView + 0) / 20 + PublicSensorRange + PublicMiscRange
+                        LabelView.Text = PublicBaseView / 20 + PublicSensorRange + PublicMiscRange
                         PublicSensorENuse = StrAry(6)
                         PublicSensorWeight = StrAry(7)
                         PublicSensorSpace = StrAry(8)

@@ -309,7 +309,7 @@ Partial Public Class TCLS
     Private Sub DataRank_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataRank.SelectedIndexChanged
         'if rank changed, Add change Unit name on Item use and update data
         If DataRank.SelectedIndex <> 0 Then
-            LabelClass.Text = CStr((DataUnit.SelectedItem & DataRank.SelectedItem))
+            LabelClass.Text = DataUnit.SelectedItem & DataRank.SelectedItem
         Else
             LabelClass.Text = CStr(DataUnit.SelectedItem)
         End If
@@ -345,31 +345,31 @@ Partial Public Class TCLS
     ''' </summary>
     Private Sub DataMech_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataMech.ValueChanged
         'when mechanic level changed
-        PublicMaxWeight = CInt(Int(PublicBaseWeight + ((PublicBaseWeight * DataMech.Value) / 120)))
-        LabelMaxWeight.Text = CStr(PublicMaxWeight)
-        PublicMaxSpace = CInt(Int(PublicBaseSpace + ((PublicBaseSpace * DataMech.Value) / 120)))
-        LabelMaxSpace.Text = CStr(PublicMaxSpace)
+        PublicMaxWeight = Int(PublicBaseWeight + ((PublicBaseWeight * DataMech.Value) / 120))
+        LabelMaxWeight.Text = PublicMaxWeight
+        PublicMaxSpace = Int(PublicBaseSpace + ((PublicBaseSpace * DataMech.Value) / 120))
+        LabelMaxSpace.Text = PublicMaxSpace
         Call EquipBasicDataUpdate()
         ' Tech is the level, plus whole thirds of education, plus whole tenths of mechanic skill,
         ' each part floored separately. Example: level 20, education 10 and mechanic 25 give 20 +
         ' 3 + 2 = 25. This formula is copied in the Edu and Level handlers.
-        LabelTech.Text = CStr(DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10))
+        LabelTech.Text = DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10)
         Call CheckTech()
     End Sub
 
     Private Sub DataTac_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataTac.ValueChanged
         Dim Cha_HealthPar As Integer
         ' Honour counts in whole steps of 10000, each worth one percent, so 19999 still gives 1.
-        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
+        Cha_HealthPar = Int(DataHonor.Value / 10000)
         ' Only the part after PublicBaseHealth is scaled by the honour bonus. Example: base 100,
         ' level 10, tac 5, engine 20, armour 30 and honour 25000 give 100 + 95 * 1.02 = 196.9,
         ' shown as 196. The same formula is repeated in the Honor and Level handlers and must stay
         ' identical.
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
+        LabelHealth.Text = Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100))
     End Sub
 
     Private Sub DataEdu_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataEdu.ValueChanged
-        LabelTech.Text = CStr(DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10))
+        LabelTech.Text = DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10)
         Call CheckTech()
     End Sub
 
@@ -378,15 +378,15 @@ Partial Public Class TCLS
     ''' </summary>
     Private Sub DataHonor_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataHonor.ValueChanged
         Dim Cha_HealthPar As Integer
-        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
+        Cha_HealthPar = Int(DataHonor.Value / 10000)
+        LabelHealth.Text = Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100))
     End Sub
 
     Private Sub DataLevel_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataLevel.ValueChanged
         Dim Cha_HealthPar As Integer
-        Cha_HealthPar = CInt(Int(DataHonor.Value / 10000))
-        LabelHealth.Text = CStr(Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100)))
-        LabelTech.Text = CStr(DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10))
+        Cha_HealthPar = Int(DataHonor.Value / 10000)
+        LabelHealth.Text = Int(PublicBaseHealth + ((DataLevel.Value * 3) + (DataTac.Value * 3) + PublicEngineHealth + PublicArmorHealth) * (1 + Cha_HealthPar / 100))
+        LabelTech.Text = DataLevel.Value + Int(DataEdu.Value / 3) + Int(DataMech.Value / 10)
         Call CheckTech()
     End Sub
 
