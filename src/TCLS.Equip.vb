@@ -262,12 +262,12 @@ Partial Public Class TCLS
 	End Sub
 	
 	Private Sub DataGridComp_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridComp.DoubleClick
-		'コンパニオン
+		'コンピュータ
 		LabelCompName.Text = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 0)
 		PublicCompTech = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 1)
 		CheckTech()
 		LabelMaxComp.Text = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 2)
-		' The same column sets both the shown limit and the value used for the compatibility
+		' The same column sets both the shown limit and the value used for the complexity
 		' overload check.
 		PublicCompMaxComp = DataGridComp.Item(DataGridComp.CurrentCell.RowNumber, 2)
 		
@@ -319,7 +319,7 @@ Partial Public Class TCLS
 			* (1 + Cha_HealthPar / 100))
 		
 		' Armor columns sit one place later than in the engine table: EN use is 5 and
-		' compatibility is 8.
+		' complexity is 8.
 		PublicArmorENuse = DataGridArmor.Item(DataGridArmor.CurrentCell.RowNumber, 5)
 		PublicArmorWeight = DataGridArmor.Item(DataGridArmor.CurrentCell.RowNumber, 6)
 		PublicArmorSpace = DataGridArmor.Item(DataGridArmor.CurrentCell.RowNumber, 7)
@@ -375,8 +375,8 @@ Partial Public Class TCLS
 	End Sub
 	
 	''' <summary>
-	''' EN use sums only engine, companion, weapon, armor and sensor. Weight, space and
-	''' compatibility sum all eight slots. It must run after the slot fields are updated, since it
+	''' EN use sums only engine, computer, weapon, armor and sensor. Weight, space and
+	''' complexity sum all eight slots. It must run after the slot fields are updated, since it
 	''' reads only the stored fields.
 	''' </summary>
 	Public Function EquipBasicDataUpdate()
@@ -403,9 +403,9 @@ Partial Public Class TCLS
 		'色の変更
 		If tmpWeight <= PublicMaxWeight Then LabelWeight.ForeColor = System.Drawing.SystemColors.ControlText Else LabelWeight.ForeColor = Color.Red
 		' A total equal to its limit is not an overload. The limits are the values last set by
-		' UnitDataUpdate or the companion.
+		' UnitDataUpdate or the computer.
 		If tmpSpace <= PublicMaxSpace Then LabelSpace.ForeColor = System.Drawing.SystemColors.ControlText Else LabelSpace.ForeColor = Color.Red
-        ' With no companion the limit is 0, so any positive compatibility total shows red.
+        ' With no computer the limit is 0, so any positive complexity total shows red.
         If tmpComp <= PublicCompMaxComp Then LabelComp.ForeColor = System.Drawing.SystemColors.ControlText Else LabelComp.ForeColor = Color.Red
     End Function
 	
@@ -450,7 +450,7 @@ Partial Public Class TCLS
 		LabelMaxEn.Text = ""
 		LabelEnRegen.Text = ""
 		
-		' Power adds nothing to EN use, so only weight, space and compatibility are cleared.
+		' Power adds nothing to EN use, so only weight, space and complexity are cleared.
 		PublicPowerWeight = 0
 		PublicPowerSpace = 0
 		PublicPowerComp = 0
@@ -471,7 +471,7 @@ Partial Public Class TCLS
 		LabelCompName.Text = "Empty"
 		LabelMaxComp.Text = ""
 		
-		' Clearing the limit to 0 makes any compatibility still used by other parts show red.
+		' Clearing the limit to 0 makes any complexity still used by other parts show red.
 		PublicCompMaxComp = 0
 		
 		PublicCompENuse = 0
